@@ -40,6 +40,7 @@ Public Class Form1
         ' ShowDialog is modal, so Form1 takes no input until Form2 closes.
         Dim Form2 As New Form2
         Form2.ShowDialog()
+        Form2.Dispose()
     End Sub
 
     Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
@@ -215,6 +216,7 @@ Public Class Form1
         ' Modal like Form2, so the menu stays blocked until Form3 closes.
         Dim Form3 As New Form3
         Form3.ShowDialog()
+        Form3.Dispose()
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
