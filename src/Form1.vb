@@ -38,9 +38,9 @@ Public Class Form1
 
     Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
         ' ShowDialog is modal, so Form1 takes no input until Form2 closes.
-        Dim Form2 As New Form2
-        Form2.ShowDialog()
-        Form2.Dispose()
+        Dim readMe As New Form2
+        readMe.ShowDialog()
+        readMe.Dispose()
     End Sub
 
     Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
@@ -214,9 +214,9 @@ Public Class Form1
 
     Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
         ' Modal like Form2, so the menu stays blocked until Form3 closes.
-        Dim Form3 As New Form3
-        Form3.ShowDialog()
-        Form3.Dispose()
+        Dim about As New Form3
+        about.ShowDialog()
+        about.Dispose()
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
