@@ -60,7 +60,7 @@ Public Class Form1Tests
         Dim log = FreshLog()
         Dim main As New Form1
         Dim items = {main.MenuItem8, main.MenuItem17}
-        For i = 0 To 1
+        For i = 0 To items.Length - 1
             items(i).PerformClick()
             Dim started = Stopwatch.StartNew()
             While (Not File.Exists(log) OrElse File.ReadAllLines(log).Length <= i) AndAlso started.ElapsedMilliseconds < 10000
